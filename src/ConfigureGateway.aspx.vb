@@ -1,0 +1,284 @@
+Imports System.IO
+Imports System.IO.File
+Imports System.IO.StreamReader
+Imports System.Web
+Imports System.Web.UI
+Imports Telerik.Web.UI
+Imports System.Web.UI.WebControls
+Imports Telerik.Web.UI.RadAjaxLoadingPanel
+Imports Passwordstate
+
+Public Class admin_remotesessions_configuregateway
+    Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
+
+    '''<summary>
+    '''litHead control.
+    '''</summary>
+    Protected WithEvents litHead As Global.System.Web.UI.WebControls.Literal
+
+    '''<summary>
+    '''RadCodeBlock1 control.
+    '''</summary>
+    Protected WithEvents RadCodeBlock1 As Global.Telerik.Web.UI.RadCodeBlock
+
+    '''<summary>
+    '''Head1 control.
+    '''</summary>
+    Protected WithEvents Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
+
+    '''<summary>
+    '''RadScriptManager1 control.
+    '''</summary>
+    Protected WithEvents RadScriptManager1 As Global.Telerik.Web.UI.RadScriptManager
+
+    '''<summary>
+    '''RadAjaxManager1 control.
+    '''</summary>
+    Protected WithEvents RadAjaxManager1 As Global.Telerik.Web.UI.RadAjaxManager
+
+    '''<summary>
+    '''Image2 control.
+    '''</summary>
+    Protected WithEvents Image2 As Global.System.Web.UI.WebControls.Image
+
+    '''<summary>
+    '''RadTabStrip1 control.
+    '''</summary>
+    Protected WithEvents RadTabStrip1 As Global.Telerik.Web.UI.RadTabStrip
+
+    '''<summary>
+    '''GatewayPort control.
+    '''</summary>
+    Protected WithEvents GatewayPort As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''PurgeSessionRecordings control.
+    '''</summary>
+    Protected WithEvents PurgeSessionRecordings As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''RecordingFolder control.
+    '''</summary>
+    Protected WithEvents RecordingFolder As Global.System.Web.UI.WebControls.TextBox
+
+    '''<summary>
+    '''AccountDetailsPage control.
+    '''</summary>
+    Protected WithEvents AccountDetailsPage As Global.Telerik.Web.UI.RadPageView
+
+    '''<summary>
+    '''RadMultiPage1 control.
+    '''</summary>
+    Protected WithEvents RadMultiPage1 As Global.Telerik.Web.UI.RadMultiPage
+
+    '''<summary>
+    '''CancelButton control.
+    '''</summary>
+    Protected WithEvents CancelButton As Global.System.Web.UI.WebControls.LinkButton
+
+    '''<summary>
+    '''SaveButton control.
+    '''</summary>
+    Protected WithEvents SaveButton As Global.System.Web.UI.WebControls.LinkButton
+
+    '''<summary>
+    '''RequiredFieldValidator1 control.
+    '''</summary>
+    Protected WithEvents RequiredFieldValidator1 As Global.System.Web.UI.WebControls.RequiredFieldValidator
+
+    '''<summary>
+    '''RequiredFieldValidator2 control.
+    '''</summary>
+    Protected WithEvents RequiredFieldValidator2 As Global.System.Web.UI.WebControls.RequiredFieldValidator
+
+    '''<summary>
+    '''RequiredFieldValidator3 control.
+    '''</summary>
+    Protected WithEvents RequiredFieldValidator3 As Global.System.Web.UI.WebControls.RequiredFieldValidator
+
+    '''<summary>
+    '''RegularExpressionValidator49 control.
+    '''</summary>
+    Protected WithEvents RegularExpressionValidator49 As Global.System.Web.UI.WebControls.RegularExpressionValidator
+
+    '''<summary>
+    '''ValidationSummary1 control.
+    '''</summary>
+    Protected WithEvents ValidationSummary1 As Global.System.Web.UI.WebControls.ValidationSummary
+
+    '''<summary>
+    '''RadAjaxPanel1 control.
+    '''</summary>
+    Protected WithEvents RadAjaxPanel1 As Global.Telerik.Web.UI.RadAjaxPanel
+
+    '''<summary>
+    '''MainPanel control.
+    '''</summary>
+    Protected WithEvents MainPanel As Global.Telerik.Web.UI.RadAjaxPanel
+
+    '''<summary>
+    '''form1 control.
+    '''</summary>
+    Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
+
+    '''<summary>
+    '''Profile property.
+    '''</summary>
+    Protected ReadOnly Property Profile() As Global.System.Web.Profile.DefaultProfile
+        Get
+            Return CType(Me.Context.Profile, Global.System.Web.Profile.DefaultProfile)
+        End Get
+    End Property
+
+    '''<summary>
+    '''ApplicationInstance property.
+    '''</summary>
+    Protected ReadOnly Property ApplicationInstance() As Global.ASP.global_asax
+        Get
+            Return CType(Me.Context.ApplicationInstance, Global.ASP.global_asax)
+        End Get
+    End Property
+
+#Region " Page Events "
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Fields are filled only on the first request, so a postback keeps what the user typed.
+        If Not Page.IsPostBack Then
+            Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+            litHead.Text = Environment.NewLine + Common.ReturnCSSStyling()
+            ' Redirect with True ends the response, so fields are never filled for a non security
+            ' administrator.
+            If Not SecurityAdmin.QueryIfSecurityAdminRole("PS Emergency Access") Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
+
+
+            ' we populate the fields and then disable saving on a passive node.
+            PopulateFields()
+
+            If Session("PassiveNode") = True Then
+                SaveButton.Enabled = False
+                ' Clearing the client script stops the disabled button from running its
+                ' client-side click handler.
+                SaveButton.OnClientClick = Nothing
+                SaveButton.CssClass = "stLink2_Disabled"
+            End If
+        End If
+    End Sub
+#End Region
+
+#Region " Button Events "
+    Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+
+        ' The file must be rewritten while Session still holds the old values, which serve as the
+        ' match text. It must also come before the settings are updated and re-queried.
+        UpdateGatewayFile()
+        SystemSetting.UpdateRemoteSessionLauncherGatewaySettings(GatewayPort.Text, PurgeSessionRecordings.Text, Common.TrimStringEnd(RecordingFolder.Text, "\"))
+
+        ' Session is reloaded so that the next save matches against the values just stored.
+        SystemSetting.QueryRemoteSessionLauncherGatewaySettings()
+
+        Response.Redirect("default.aspx")
+    End Sub
+    Private Sub CancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+        Response.Redirect("default.aspx")
+    End Sub
+#End Region
+
+#Region " External Functions and Routines "
+    Sub PopulateFields()
+        SystemSetting.QueryRemoteSessionLauncherGatewaySettings()
+
+        GatewayPort.Text = Session("GatewayPort")
+        PurgeSessionRecordings.Text = Session("PurgeSessionRecordings")
+        RecordingFolder.Text = Session("RecordingFolder")
+    End Sub
+    ''' <summary>
+    ''' Rewrites the port, recdir and html lines of gateway.conf from the old Session values to the
+    ''' values on the form.
+    ''' </summary>
+    Sub UpdateGatewayFile()
+
+        Dim StrOut = ""
+        Dim ReadIN = ""
+        Dim WriteOut = ""
+        Dim Config_File = ""
+        Dim ConfigFileContents = ""
+        Dim ExistingLineToReplace = ""
+        Dim NewLineToReplace = ""
+        Dim CurrentConfigValue = ""
+        Dim NewConfigValue = ""
+        Dim PurgeSessionRecordings = ""
+        Dim GatewayPort = ""
+        Dim RecordingFolder = ""
+
+        RecordingFolder = Me.RecordingFolder.Text
+        ' The folder goes through the same TrimStringEnd call as the stored setting, so the file
+        ' and the setting get the same text.
+        RecordingFolder = Common.TrimStringEnd(RecordingFolder, "\")
+
+
+        Try
+
+            ' The old values are taken from Session, so they must still match the file's current
+            ' text. For example, Session port 443 and new port 8443 turn "port = 443" into "port =
+            ' 8443". String.Replace changes every match, and if no match is found that key is left
+            ' as it was.
+            Config_File = HttpContext.Current.Server.MapPath("/hosts/gateway/gateway.conf")
+            Dim fs As StreamReader = OpenText(Config_File)
+            ConfigFileContents = fs.ReadToEnd()
+
+            ' replace gateway port
+            CurrentConfigValue = "port = " & Session("GatewayPort")
+            NewConfigValue = "port = " & Me.GatewayPort.Text
+            StrOut = ConfigFileContents.Replace(CurrentConfigValue, NewConfigValue)
+
+            ' replace recording directory (folder)
+            CurrentConfigValue = "recdir = " & Session("RecordingFolder").Replace("\", "\\")
+            NewConfigValue = "recdir = " & RecordingFolder.Replace("\", "\\")
+            StrOut = StrOut.Replace(CurrentConfigValue, NewConfigValue)
+
+            ' replace html directory (folder)
+            CurrentConfigValue = "html = " & Session("RecordingFolder").Replace("\", "\\")
+            NewConfigValue = "html = " & RecordingFolder.Replace("\", "\\")
+            StrOut = StrOut.Replace(CurrentConfigValue, NewConfigValue)
+
+            ' The reader must be closed before WriteTextFile recreates the same file. Otherwise
+            ' the open read handle would block the write.
+            fs.Close()
+
+            WriteTextFile("/hosts/gateway/gateway.conf", StrOut)
+
+            fs.Dispose()
+
+        Catch ex As Exception
+            HttpContext.Current.Session("ErrorCode") = ex.Message.ToString
+            HttpContext.Current.Session("stacktrace") = ex.StackTrace.ToString
+            Common.AddDebugInfoData("General Error", "Error Code = " & ex.Message.ToString & ", StackTrace = " & ex.StackTrace.ToString, "Error")
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Maps the virtual path and writes strContents to that file.
+    ''' </summary>
+    Public Shared Sub WriteTextFile(ByVal strFileNameAndPath As String, ByVal strContents As String)
+        Try
+
+            Dim objFile As String
+            objFile = HttpContext.Current.Server.MapPath(strFileNameAndPath)
+
+
+            ' CreateText truncates any existing file, so strContents becomes the whole file.
+            Dim objSW As StreamWriter = File.CreateText(objFile)
+            objSW.Write(strContents)
+            objSW.Flush()
+            objSW.Close()
+
+        Catch ex As Exception
+            HttpContext.Current.Session("ErrorCode") = ex.Message.ToString
+            HttpContext.Current.Session("stacktrace") = ex.StackTrace.ToString
+            Common.AddDebugInfoData("General Error", "Error Code = " & ex.Message.ToString & ", StackTrace = " & ex.StackTrace.ToString, "Error")
+        End Try
+
+    End Sub
+#End Region
+
+End Class
