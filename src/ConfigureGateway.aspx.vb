@@ -8,24 +8,14 @@ Imports System.Web.UI.WebControls
 Imports Telerik.Web.UI.RadAjaxLoadingPanel
 Imports Passwordstate
 
-Public Class admin_remotesessions_configuregateway
+Partial Public Class admin_remotesessions_configuregateway
     Inherits System.Web.UI.Page
     Implements System.Web.SessionState.IRequiresSessionState
-
-    '''<summary>
-    '''litHead control.
-    '''</summary>
-    Protected WithEvents litHead As Global.System.Web.UI.WebControls.Literal
 
     '''<summary>
     '''RadCodeBlock1 control.
     '''</summary>
     Protected WithEvents RadCodeBlock1 As Global.Telerik.Web.UI.RadCodeBlock
-
-    '''<summary>
-    '''Head1 control.
-    '''</summary>
-    Protected WithEvents Head1 As Global.System.Web.UI.HtmlControls.HtmlHead
 
     '''<summary>
     '''RadScriptManager1 control.
@@ -38,29 +28,9 @@ Public Class admin_remotesessions_configuregateway
     Protected WithEvents RadAjaxManager1 As Global.Telerik.Web.UI.RadAjaxManager
 
     '''<summary>
-    '''Image2 control.
-    '''</summary>
-    Protected WithEvents Image2 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
     '''RadTabStrip1 control.
     '''</summary>
     Protected WithEvents RadTabStrip1 As Global.Telerik.Web.UI.RadTabStrip
-
-    '''<summary>
-    '''GatewayPort control.
-    '''</summary>
-    Protected WithEvents GatewayPort As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''PurgeSessionRecordings control.
-    '''</summary>
-    Protected WithEvents PurgeSessionRecordings As Global.System.Web.UI.WebControls.TextBox
-
-    '''<summary>
-    '''RecordingFolder control.
-    '''</summary>
-    Protected WithEvents RecordingFolder As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''AccountDetailsPage control.
@@ -73,41 +43,6 @@ Public Class admin_remotesessions_configuregateway
     Protected WithEvents RadMultiPage1 As Global.Telerik.Web.UI.RadMultiPage
 
     '''<summary>
-    '''CancelButton control.
-    '''</summary>
-    Protected WithEvents CancelButton As Global.System.Web.UI.WebControls.LinkButton
-
-    '''<summary>
-    '''SaveButton control.
-    '''</summary>
-    Protected WithEvents SaveButton As Global.System.Web.UI.WebControls.LinkButton
-
-    '''<summary>
-    '''RequiredFieldValidator1 control.
-    '''</summary>
-    Protected WithEvents RequiredFieldValidator1 As Global.System.Web.UI.WebControls.RequiredFieldValidator
-
-    '''<summary>
-    '''RequiredFieldValidator2 control.
-    '''</summary>
-    Protected WithEvents RequiredFieldValidator2 As Global.System.Web.UI.WebControls.RequiredFieldValidator
-
-    '''<summary>
-    '''RequiredFieldValidator3 control.
-    '''</summary>
-    Protected WithEvents RequiredFieldValidator3 As Global.System.Web.UI.WebControls.RequiredFieldValidator
-
-    '''<summary>
-    '''RegularExpressionValidator49 control.
-    '''</summary>
-    Protected WithEvents RegularExpressionValidator49 As Global.System.Web.UI.WebControls.RegularExpressionValidator
-
-    '''<summary>
-    '''ValidationSummary1 control.
-    '''</summary>
-    Protected WithEvents ValidationSummary1 As Global.System.Web.UI.WebControls.ValidationSummary
-
-    '''<summary>
     '''RadAjaxPanel1 control.
     '''</summary>
     Protected WithEvents RadAjaxPanel1 As Global.Telerik.Web.UI.RadAjaxPanel
@@ -116,11 +51,6 @@ Public Class admin_remotesessions_configuregateway
     '''MainPanel control.
     '''</summary>
     Protected WithEvents MainPanel As Global.Telerik.Web.UI.RadAjaxPanel
-
-    '''<summary>
-    '''form1 control.
-    '''</summary>
-    Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 
     '''<summary>
     '''Profile property.

@@ -1,8 +1,7 @@
 Option Strict On
 Option Explicit On
 
-Namespace ASP
-Partial Public Class admin_remotesessions_configuregateway_aspx
+Partial Public Class admin_remotesessions_configuregateway
 
     '''<summary>
     '''head control.
@@ -130,4 +129,3 @@ Partial Public Class admin_remotesessions_configuregateway_aspx
     '''</remarks>
     Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 End Class
-End Namespace
