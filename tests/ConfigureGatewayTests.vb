@@ -90,6 +90,7 @@ Public Class ConfigureGatewayTests
         Using site As New Site()
             Dim html = Open(site.SignIn(True))
             Assert.Contains("if (!window.ValidatorOnSubmit()) return false;", html)
+            Assert.Contains("<a id=""SaveButton"" class=""stLink2"" href=""javascript:WebForm_DoPostback(&quot;SaveButton&quot;,&quot;&quot;,null,false,true,", html)
             For Each message In {"Gateway Port is a required field", "Session Recording Folder is a required field",
                                  "Purge Recorded Sessions is a required field",
                                  "Please enter a positive integer value for the Purge Recorded Sessions setting"}
