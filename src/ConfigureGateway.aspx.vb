@@ -72,13 +72,14 @@ Partial Public Class admin_remotesessions_configuregateway
 
 #Region " Page Events "
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Redirect with True ends the response, so fields are never filled and no postback event
+        ' is raised for a non security administrator.
+        If Not SecurityAdmin.QueryIfSecurityAdminRole("PS Emergency Access") Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
+
         ' Fields are filled only on the first request, so a postback keeps what the user typed.
         If Not Page.IsPostBack Then
             Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
             litHead.Text = Environment.NewLine + Common.ReturnCSSStyling()
-            ' Redirect with True ends the response, so fields are never filled for a non security
-            ' administrator.
-            If Not SecurityAdmin.QueryIfSecurityAdminRole("PS Emergency Access") Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
 
 
             ' we populate the fields and then disable saving on a passive node.
@@ -97,6 +98,7 @@ Partial Public Class admin_remotesessions_configuregateway
 
 #Region " Button Events "
     Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+        If Not Page.IsValid Then Exit Sub
 
         ' The file must be rewritten while Session still holds the old values, which serve as the
         ' match text. It must also come before the settings are updated and re-queried.
@@ -153,31 +155,31 @@ Partial Public Class admin_remotesessions_configuregateway
             ' 8443". String.Replace changes every match, and if no match is found that key is left
             ' as it was.
             Config_File = HttpContext.Current.Server.MapPath("/hosts/gateway/gateway.conf")
-            Dim fs As StreamReader = OpenText(Config_File)
-            ConfigFileContents = fs.ReadToEnd()
+            Using fs As StreamReader = OpenText(Config_File)
+                ConfigFileContents = fs.ReadToEnd()
 
-            ' replace gateway port
-            CurrentConfigValue = "port = " & Session("GatewayPort")
-            NewConfigValue = "port = " & Me.GatewayPort.Text
-            StrOut = ConfigFileContents.Replace(CurrentConfigValue, NewConfigValue)
+                ' replace gateway port
+                CurrentConfigValue = "port = " & Session("GatewayPort")
+                NewConfigValue = "port = " & Me.GatewayPort.Text
+                StrOut = ConfigFileContents.Replace(CurrentConfigValue, NewConfigValue)
 
-            ' replace recording directory (folder)
-            CurrentConfigValue = "recdir = " & Session("RecordingFolder").Replace("\", "\\")
-            NewConfigValue = "recdir = " & RecordingFolder.Replace("\", "\\")
-            StrOut = StrOut.Replace(CurrentConfigValue, NewConfigValue)
+                ' replace recording directory (folder)
+                CurrentConfigValue = "recdir = " & Session("RecordingFolder").Replace("\", "\\")
+                NewConfigValue = "recdir = " & RecordingFolder.Replace("\", "\\")
+                StrOut = StrOut.Replace(CurrentConfigValue, NewConfigValue)
 
-            ' replace html directory (folder)
-            CurrentConfigValue = "html = " & Session("RecordingFolder").Replace("\", "\\")
-            NewConfigValue = "html = " & RecordingFolder.Replace("\", "\\")
-            StrOut = StrOut.Replace(CurrentConfigValue, NewConfigValue)
+                ' replace html directory (folder)
+                CurrentConfigValue = "html = " & Session("RecordingFolder").Replace("\", "\\")
+                NewConfigValue = "html = " & RecordingFolder.Replace("\", "\\")
+                StrOut = StrOut.Replace(CurrentConfigValue, NewConfigValue)
 
-            ' The reader must be closed before WriteTextFile recreates the same file. Otherwise
-            ' the open read handle would block the write.
-            fs.Close()
+                ' The reader must be closed before WriteTextFile recreates the same file. Otherwise
+                ' the open read handle would block the write.
+                fs.Close()
 
-            WriteTextFile("/hosts/gateway/gateway.conf", StrOut)
+                WriteTextFile("/hosts/gateway/gateway.conf", StrOut)
 
-            fs.Dispose()
+            End Using
 
         Catch ex As Exception
             HttpContext.Current.Session("ErrorCode") = ex.Message.ToString
@@ -197,10 +199,11 @@ Partial Public Class admin_remotesessions_configuregateway
 
 
             ' CreateText truncates any existing file, so strContents becomes the whole file.
-            Dim objSW As StreamWriter = File.CreateText(objFile)
-            objSW.Write(strContents)
-            objSW.Flush()
-            objSW.Close()
+            Using objSW As StreamWriter = File.CreateText(objFile)
+                objSW.Write(strContents)
+                objSW.Flush()
+                objSW.Close()
+            End Using
 
         Catch ex As Exception
             HttpContext.Current.Session("ErrorCode") = ex.Message.ToString

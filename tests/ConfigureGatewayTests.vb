@@ -69,6 +69,13 @@ Public Class ConfigureGatewayTests
             Assert.Equal("/error/nonsecurityadmin.aspx", response.Headers.Location.OriginalString)
             Assert.DoesNotContain("GatewayPort", response.Content.ReadAsStringAsync().Result)
             Assert.Equal(HttpStatusCode.Unauthorized, site.Anonymous().GetAsync(Site.PagePath).Result.StatusCode)
+
+            ' A Save postback, made from the page as an administrator got it, is refused as well.
+            Dim conf = File.ReadAllText(site.FileOf("hosts/gateway/gateway.conf"))
+            response = Site.PostBack(site.SignIn(False), Open(site.SignIn(True)), "SaveButton", "GatewayPort", "8443")
+            Assert.Equal("/error/nonsecurityadmin.aspx", response.Headers.Location.OriginalString)
+            Assert.Equal(conf, File.ReadAllText(site.FileOf("hosts/gateway/gateway.conf")))
+            Assert.Equal("443", site.Setting("GatewayPort"))
         End Using
     End Sub
 
