@@ -130,16 +130,10 @@ Partial Public Class admin_remotesessions_configuregateway
     Sub UpdateGatewayFile()
 
         Dim StrOut = ""
-        Dim ReadIN = ""
-        Dim WriteOut = ""
         Dim Config_File = ""
         Dim ConfigFileContents = ""
-        Dim ExistingLineToReplace = ""
-        Dim NewLineToReplace = ""
         Dim CurrentConfigValue = ""
         Dim NewConfigValue = ""
-        Dim PurgeSessionRecordings = ""
-        Dim GatewayPort = ""
         Dim RecordingFolder = ""
 
         RecordingFolder = Me.RecordingFolder.Text
