@@ -4,7 +4,7 @@ Option Explicit On
 Partial Public Class admin_remotesessions_configuregateway
 
     '''<summary>
-    '''head control.
+    '''Head1 control.
     '''</summary>
     '''<remarks>
     '''Auto-generated field.
